@@ -4,12 +4,6 @@ Public Class CommentButtonsTests
 
     Private Shared ReadOnly NotReadyMade As String() = {"Comment", "EditComments", "InsertCustomComment"}
 
-    Private Shared Function ButtonHandlers() As IEnumerable(Of Reflection.MethodInfo)
-        Return GetType(ConnectTur41).GetMethods().Where(
-            Function(m) m.ReturnType Is GetType(Void) AndAlso m.GetParameters().Length = 1 AndAlso
-                        m.GetParameters()(0).ParameterType Is GetType(Microsoft.Office.Core.IRibbonControl))
-    End Function
-
     <Fact>
     Public Sub BlankCommentButtonAddsOneEmptyCommentOnTheSelection()
         Dim session As New WordSession()
@@ -33,7 +27,7 @@ Public Class CommentButtonsTests
 
     <Fact>
     Public Sub EveryReadyMadeButtonAddsOneCommentWithTextOnTheSelection()
-        Dim handlers = ButtonHandlers().Where(Function(m) Not NotReadyMade.Contains(m.Name)).ToList()
+        Dim handlers = WordSession.ButtonHandlers().Where(Function(m) Not NotReadyMade.Contains(m.Name)).ToList()
         Assert.Equal(629, handlers.Count)
 
         For Each handler In handlers

@@ -22,10 +22,7 @@ Public Class RibbonTests
     Public Sub EveryButtonHandlerButInsertCustomCommentHasOneButton()
         Dim actions = Markup().Descendants().Select(Function(e) e.Attribute("onAction")).
             Where(Function(a) a IsNot Nothing).Select(Function(a) a.Value).ToList()
-        Dim handlers = GetType(ConnectTur41).GetMethods().
-            Where(Function(m) m.ReturnType Is GetType(Void) AndAlso m.GetParameters().Length = 1 AndAlso
-                              m.GetParameters()(0).ParameterType Is GetType(Microsoft.Office.Core.IRibbonControl)).
-            Select(Function(m) m.Name).Where(Function(name) name <> "InsertCustomComment").ToList()
+        Dim handlers = WordSession.ButtonHandlers().Select(Function(m) m.Name).Where(Function(name) name <> "InsertCustomComment").ToList()
 
         Assert.Equal(handlers.OrderBy(Function(n) n, StringComparer.Ordinal), actions.OrderBy(Function(n) n, StringComparer.Ordinal))
     End Sub

@@ -20,6 +20,13 @@ Friend Class WordSession
         AddIn.OnConnection(application, Extensibility.ext_ConnectMode.ext_cm_Startup, Nothing, custom)
     End Sub
 
+    ''' <summary>The public Subs that take one IRibbonControl, as a ribbon button's onAction needs.</summary>
+    Public Shared Function ButtonHandlers() As IEnumerable(Of Reflection.MethodInfo)
+        Return GetType(ConnectTur41).GetMethods().Where(
+            Function(m) m.ReturnType Is GetType(Void) AndAlso m.GetParameters().Length = 1 AndAlso
+                        m.GetParameters()(0).ParameterType Is GetType(Microsoft.Office.Core.IRibbonControl))
+    End Function
+
     Public Function CallBack(ByVal name As String, Optional ByVal controlId As String = "") As Object
         Return GetType(ConnectTur41).GetMethod(name).Invoke(AddIn, {New RibbonControl(controlId)})
     End Function
