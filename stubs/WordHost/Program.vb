@@ -121,13 +121,12 @@ Module Program
         Next
     End Sub
 
+    ''' <summary>The control with the id, the dynamic menus' items asked for afresh first.</summary>
     Private Function FindControl(ByVal markup As XElement, ByVal controlId As String) As XElement
-        Dim control = markup.Descendants().FirstOrDefault(Function(e) Id(e) = controlId)
         For Each menu In markup.Descendants().Where(Function(e) e.Name.LocalName = "dynamicMenu").ToList()
-            If control IsNot Nothing Then Exit For
-            control = DynamicItems(menu).FirstOrDefault(Function(e) Id(e) = controlId)
+            DynamicItems(menu)
         Next
-        Return control
+        Return markup.Descendants().FirstOrDefault(Function(e) Id(e) = controlId)
     End Function
 
     ''' <summary>Clicks a control where it and the menus holding it are enabled.</summary>
