@@ -631,7 +631,7 @@ Partial Public Class ConnectTur41
         ' This text's statements about which separators each style uses overlap with
         ' RefOrderBibliogrphy and RefOrderReferenceList. Compare all three before editing any one
         ' of them.
-        Dim CommentString As Object = "When writing citations in the notes-bibliography style, different parts of the citation are separated mainly by periods. When writing in reference list style, the elements of the reference entry are mainly separated by commas (Turabian Chapter 16, 16.1.2, p. 149)."
+        Dim CommentString As Object = "When writing citations in the notes-bibliography style, different parts of the citation are separated mainly by commas. When writing in reference list style, the elements of the reference entry are mainly separated by periods (Turabian Chapter 16, 16.1.2, p. 149)."
         mycomments.Add(selectionrange, CommentString)
     End Sub
 

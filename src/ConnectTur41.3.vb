@@ -273,7 +273,7 @@ Partial Public Class ConnectTur41
         applicationObject.Selection.Comments.Add(applicationObject.Selection.Range, com)
     End Sub
     Public Sub endine(ByVal control As Microsoft.Office.Core.IRibbonControl)
-        Dim com As String = "If the regular verb ends in -e remove the -e and add -ing to from the present participle (e.g., fry-frying)."
+        Dim com As String = "If the regular verb ends in -e remove the -e and add -ing to from the present participle (e.g., make-making)."
 
         applicationObject.Selection.Comments.Add(applicationObject.Selection.Range, com)
     End Sub
@@ -293,7 +293,7 @@ Partial Public Class ConnectTur41
         applicationObject.Selection.Comments.Add(applicationObject.Selection.Range, com)
     End Sub
     Public Sub vowelconsvowelunstressed(ByVal control As Microsoft.Office.Core.IRibbonControl)
-        Dim com As String = "If the regular verb of two or more syllables ends in an unstressed consonant-vowel-consonant combination add -ing to form the present participle (e.g., refer-referring). "
+        Dim com As String = "If the regular verb of two or more syllables ends in an unstressed consonant-vowel-consonant combination add -ing to form the present participle (e.g., visit-visiting). "
 
         applicationObject.Selection.Comments.Add(applicationObject.Selection.Range, com)
     End Sub

@@ -376,7 +376,7 @@ Partial Public Class ConnectTur41
     ''' </summary>
     Public Sub ParagraphTypeCompareContrastTransitionSimilarities(ByVal control As Microsoft.Office.Core.IRibbonControl)
 
-        applicationObject.Selection.Comments.Add(applicationObject.Selection.Range, "Transitional phrases or words that emphasize similarities (e.g., at the same time, in the same way, and similarly) are effective in classification paragraphs.")
+        applicationObject.Selection.Comments.Add(applicationObject.Selection.Range, "Transitional phrases or words that emphasize similarities (e.g., at the same time, in the same way, and similarly) are effective in compare-contrast paragraphs.")
 
     End Sub
 

@@ -315,7 +315,7 @@ Partial Public Class ConnectTur41
         ' doubled straight quote. That is why this text names the marks in words and shows ' '
         ' instead.
         comment.Add(range, _
-                 "Double quotation marks are used when something is quoted within a quote. The outer-most quotation is indicated by double quote marks and a quote within the quote is indicated by single quote marks (i.e. ' ') (Turabian Chapter 25, 25.2.1.2, p. 349).")
+                 "Single quotation marks are used when something is quoted within a quote. The outer-most quotation is indicated by double quote marks and a quote within the quote is indicated by single quote marks (i.e. ' ') (Turabian Chapter 25, 25.2.1.2, p. 349).")
 
     End Sub
 

@@ -287,7 +287,7 @@ Partial Public Class ConnectTur41
     Public Sub CourseTitle(ByVal control As Office.IRibbonControl)
         Dim comment As Word.Comments = applicationObject.Selection.Comments
         Dim range As Word.Range = applicationObject.Selection.Range
-        comment.Add(range, "The title page should include the date (with department and course number) (Chapter 2, 2.1.2, p. 376).")
+        comment.Add(range, "The title page should include the course title (with department and course number) (Chapter 2, 2.1.2, p. 376).")
     End Sub
 
     Public Sub DatePaper(ByVal control As Office.IRibbonControl)

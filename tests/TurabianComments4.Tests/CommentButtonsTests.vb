@@ -25,6 +25,19 @@ Public Class CommentButtonsTests
         Assert.Equal(WordSession.Phrase, comment.Scope.Text)
     End Sub
 
+    <Theory>
+    <InlineData("RefPunctuation", "the notes-bibliography style, different parts of the citation are separated mainly by commas. When writing in reference list style, the elements of the reference entry are mainly separated by periods")>
+    <InlineData("vowelconsvowelunstressed", "unstressed consonant-vowel-consonant combination add -ing to form the present participle (e.g., visit-visiting)")>
+    <InlineData("endine", "ends in -e remove the -e and add -ing to from the present participle (e.g., make-making)")>
+    <InlineData("ParagraphTypeCompareContrastTransitionSimilarities", "are effective in compare-contrast paragraphs.")>
+    <InlineData("CourseTitle", "The title page should include the course title (with department and course number)")>
+    Public Sub ButtonsGiveTheAdviceTheirRuleStates(ByVal handler As String, ByVal advice As String)
+        Dim session As New WordSession()
+        session.CallBack(handler)
+
+        Assert.Contains(advice, Assert.Single(session.Document.Comments).Text)
+    End Sub
+
     <Fact>
     Public Sub EveryReadyMadeButtonAddsOneCommentWithTextOnTheSelection()
         Dim handlers = WordSession.ButtonHandlers().Where(Function(m) Not NotReadyMade.Contains(m.Name)).ToList()
