@@ -24,13 +24,10 @@ Partial Public Class ConnectTur41
         ' is non-empty, so when only an insertion point is selected, Word decides what the
         ' comment attaches to.
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        ' This is declared Object because the Text parameter of Comments.Add is typed Object
-        ' and passed by reference in the Word interop.
-        Dim comment As Object = "Place the adjective(s) after the linking verb that is related to the noun."
         ' Nothing looks for an identical comment already on the range, so each click adds
         ' another one. COM errors raised by Add are not caught here and go back to the ribbon
         ' host.
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "Place the adjective(s) after the linking verb that is related to the noun.")
     End Sub
 
     ''' <summary>
@@ -40,15 +37,13 @@ Partial Public Class ConnectTur41
     Public Sub ModifierAdjectivesorder(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "When using two or more adjectives they should be ordered by: number, quality, size or shape, age, color, origin, and type."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "When using two or more adjectives they should be ordered by: number, quality, size or shape, age, color, origin, and type.")
     End Sub
 
     Public Sub ModifierAdverbly(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "Modify this verb with an adverb. Adverbs can be created for most adjectives by simply adding -ly to the end."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "Modify this verb with an adverb. Adverbs can be created for most adjectives by simply adding -ly to the end.")
     End Sub
 
     ''' <summary>
@@ -58,43 +53,37 @@ Partial Public Class ConnectTur41
     Public Sub ModifierMisplacedModiferword(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "It is uncertain what this word is intended to describe (or modify). Rewrite the sentence so that the intended meaning is more clear."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "It is uncertain what this word is intended to describe (or modify). Rewrite the sentence so that the intended meaning is more clear.")
     End Sub
 
     Public Sub ModifierMisplacedModiferprepositionalphrase(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "It is uncertain what this prepositional phrase is intended to describe (or modify). Rewrite the sentence so that your intended meaning is more clear."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "It is uncertain what this prepositional phrase is intended to describe (or modify). Rewrite the sentence so that your intended meaning is more clear.")
     End Sub
 
     Public Sub ModifierMisplacedModiferpresentparticiple(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "It is uncertain what this present participle phrase is intended to describe (or modify). Rewrite the sentence so that your intended meaning is more clear."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "It is uncertain what this present participle phrase is intended to describe (or modify). Rewrite the sentence so that your intended meaning is more clear.")
     End Sub
 
     Public Sub ModifierMisplacedModiferpastparticiple(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "It is uncertain what this past participle phrase is intended to describe (or modify). Rewrite the sentence so that your intended meaning is more clear."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "It is uncertain what this past participle phrase is intended to describe (or modify). Rewrite the sentence so that your intended meaning is more clear.")
     End Sub
 
     Public Sub ModifierMisplacedModiferdependentclause(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "It is uncertain what this dependent clause is intended to describe (or modify). Rewrite the sentence so that your intended meaning is more clear."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "It is uncertain what this dependent clause is intended to describe (or modify). Rewrite the sentence so that your intended meaning is more clear.")
     End Sub
 
     Public Sub ModifierDanglingModifier(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "This modifying phrase (i.e., dangling modifier) is not clearly connected with the rest of the sentence. Rewrite so that your intended meaning is more clear."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "This modifying phrase (i.e., dangling modifier) is not clearly connected with the rest of the sentence. Rewrite so that your intended meaning is more clear.")
     End Sub
 
     ''' <summary>
@@ -105,16 +94,14 @@ Partial Public Class ConnectTur41
     Public Sub ParagraphTopicSentenceIntroduce(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "The topic sentence should introduce the topic of the paragraph."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "The topic sentence should introduce the topic of the paragraph.")
     End Sub
 
     Public Sub ParagraphTopicSentenceNeedControllingIdea(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
         ' The trailing space is inserted into the comment exactly as written.
-        Dim comment As Object = "The topic sentence should have a controlling idea. "
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "The topic sentence should have a controlling idea. ")
     End Sub
 
 
@@ -125,22 +112,19 @@ Partial Public Class ConnectTur41
     Public Sub MissingOrganizingSentence(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "This paragraph is missing an introductory/organizing sentence or two."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "This paragraph is missing an introductory/organizing sentence or two.")
     End Sub
 
     Public Sub SentenceOrder(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "Sentences in a paragraph should be ordered systematically (e.g., compare and contrast, chronological, simple to complex, less important to more important, etc.)."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "Sentences in a paragraph should be ordered systematically (e.g., compare and contrast, chronological, simple to complex, less important to more important, etc.).")
     End Sub
 
     Public Sub CommunicateOrder(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "Inform the reader of sentence organization with the use of transitional words (e.g., first or more important)."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "Inform the reader of sentence organization with the use of transitional words (e.g., first or more important).")
     End Sub
 
     ''' <summary>
@@ -150,43 +134,37 @@ Partial Public Class ConnectTur41
     Public Sub ParagraphTopicSentenceMostGeneral(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "The topic sentence should be the most general sentence in the paragraph."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "The topic sentence should be the most general sentence in the paragraph.")
     End Sub
 
     Public Sub ParagraphTopicSentenceProvideParagraphTheme(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "The controlling idea in the topic sentence should inform the user of the theme of the paragraph."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "The controlling idea in the topic sentence should inform the user of the theme of the paragraph.")
     End Sub
 
     Public Sub RelateTopicSentence(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "Each paragraph should address only one idea. The topic sentence and all other sentences within the paragraph should relate and address the same idea."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "Each paragraph should address only one idea. The topic sentence and all other sentences within the paragraph should relate and address the same idea.")
     End Sub
 
     Public Sub ParagraphTopicSentenceNeedOne(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "The paragraph is missing a topic sentence."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "The paragraph is missing a topic sentence.")
     End Sub
 
     Public Sub ParagraphTopicSentenceIncomplete(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "The topic sentence is incomplete."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "The topic sentence is incomplete.")
     End Sub
 
     Public Sub ParagraphTopicSentenceClarify(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "The topic sentence is unclear."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "The topic sentence is unclear.")
     End Sub
 
     ''' <summary>
@@ -196,22 +174,19 @@ Partial Public Class ConnectTur41
     Public Sub ParagraphTopicSentenceNarrow(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "Your controlling idea needs to be more specific."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "Your controlling idea needs to be more specific.")
     End Sub
 
     Public Sub ParagraphTopicSentenceExpand(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "Expand on the controlling idea in the topic sentence."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "Expand on the controlling idea in the topic sentence.")
     End Sub
 
     Public Sub ParagraphTopicSentenceBroaden(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "Your controlling idea is too specific."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "Your controlling idea is too specific.")
     End Sub
 
     ''' <summary>
@@ -221,36 +196,31 @@ Partial Public Class ConnectTur41
     Public Sub ParagraphConcludingSentenceNeedOne(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "You need a concluding sentence here."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "You need a concluding sentence here.")
     End Sub
 
     Public Sub ParagraphConcludingSentenceFinalObservation(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "Conclude with an interesting final observation here."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "Conclude with an interesting final observation here.")
     End Sub
 
     Public Sub ParagraphConcludingSentencePrediction(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "Conclude by suggesting an outcome that is supported by your paragraph."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "Conclude by suggesting an outcome that is supported by your paragraph.")
     End Sub
 
     Public Sub ParagraphConcludingSentencePathForward(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "Conclude by suggesting a path forward."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "Conclude by suggesting a path forward.")
     End Sub
 
     Public Sub ParagraphConcludingSentenceFlow(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "This last sentence should logically lead the reader to the next paragraph or section."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "This last sentence should logically lead the reader to the next paragraph or section.")
     End Sub
 
     Public Sub ParagraphConcludingSentenceRestate(ByVal control As Microsoft.Office.Core.IRibbonControl)
@@ -258,15 +228,13 @@ Partial Public Class ConnectTur41
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
         ' This text has no final period, unlike its neighbours, and is inserted exactly as
         ' written.
-        Dim comment As Object = "The concluding sentence should restate the main idea of the paragraph"
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "The concluding sentence should restate the main idea of the paragraph")
     End Sub
 
     Public Sub ParagraphConcludingSentenceInterpretation(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "The concluding sentence should summarize the significance of your interpretation."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "The concluding sentence should summarize the significance of your interpretation.")
     End Sub
 
     ''' <summary>
@@ -275,8 +243,7 @@ Partial Public Class ConnectTur41
     Public Sub ParagraphConcludingNothinNew(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "New information. A conclusion should not present data that is not introduced and discussed in the paper's introduction and body."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "New information. A conclusion should not present data that is not introduced and discussed in the paper's introduction and body.")
     End Sub
 
     ''' <summary>
@@ -286,8 +253,7 @@ Partial Public Class ConnectTur41
     Public Sub NewParagraph(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "This sentence should be a new paragraph."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "This sentence should be a new paragraph.")
     End Sub
 
     ''' <summary>
@@ -296,8 +262,7 @@ Partial Public Class ConnectTur41
     Public Sub NoNewParagraph(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "This sentence should not begin a new paragraph. Combine and integrate this into the previous paragraph to make the organization clearer and more logical."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "This sentence should not begin a new paragraph. Combine and integrate this into the previous paragraph to make the organization clearer and more logical.")
     End Sub
 
     ''' <summary>
@@ -307,8 +272,7 @@ Partial Public Class ConnectTur41
     Public Sub ParagraphTooLong(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "In most writing, excessively long paragraphs should be avoided."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "In most writing, excessively long paragraphs should be avoided.")
     End Sub
 
     Public Sub ParagraphTooShort(ByVal control As Microsoft.Office.Core.IRibbonControl)
@@ -316,8 +280,7 @@ Partial Public Class ConnectTur41
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
         ' The four-sentence threshold exists only in this text. Nothing counts sentences, so
         ' changing the number here changes only what the student reads.
-        Dim comment As Object = "Avoid short paragraphs (i.e., less than four sentences). Reserve the use of short paragraphs for introductions, conclusions, and lists."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "Avoid short paragraphs (i.e., less than four sentences). Reserve the use of short paragraphs for introductions, conclusions, and lists.")
     End Sub
 
 
@@ -330,8 +293,7 @@ Partial Public Class ConnectTur41
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
         ' This literal contains a typographic apostrophe, so the source file has to stay in an
         ' encoding that preserves that character, or the inserted comment text changes.
-        Dim comment As Object = "This part of the paper isn’t clearly related to your stated topic. Revise or remove this section to increase the clarity and strength of the text."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "This part of the paper isn’t clearly related to your stated topic. Revise or remove this section to increase the clarity and strength of the text.")
     End Sub
 
     ''' <summary>
@@ -341,57 +303,49 @@ Partial Public Class ConnectTur41
     Public Sub StateEarlier(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "This should be introduced earlier in the paper."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "This should be introduced earlier in the paper.")
     End Sub
 
     Public Sub StateLater(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "This should be introduced later in the paper."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "This should be introduced later in the paper.")
     End Sub
 
     Public Sub ConnectionUnclear(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "The connection between these ideas is unclear."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "The connection between these ideas is unclear.")
     End Sub
 
     Public Sub AbruptChange(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "Abrupt change of focus or topic. Need to start a new paragraph or insert transitional word, phrase or clause."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "Abrupt change of focus or topic. Need to start a new paragraph or insert transitional word, phrase or clause.")
     End Sub
 
     Public Sub Sequencing(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "This paragraph does not logically follow from the previous one."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "This paragraph does not logically follow from the previous one.")
     End Sub
 
     Public Sub NotReallyNew(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "This information is presented here as if it were new, which it is not (it was mentioned previously)."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "This information is presented here as if it were new, which it is not (it was mentioned previously).")
     End Sub
 
     Public Sub MoreDetail(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "Add additional detail to more fully explain or support this line of thought."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "Add additional detail to more fully explain or support this line of thought.")
     End Sub
 
     Public Sub EaseIntoDifficult(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "Allow the reader to ease into new information and tough subject matter within the paper. Start the paragraph with familiar information and then slowly introduce the detail and unfamiliar information. Always assume the reader is not as familiar with the subject as the writer."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "Allow the reader to ease into new information and tough subject matter within the paper. Start the paragraph with familiar information and then slowly introduce the detail and unfamiliar information. Always assume the reader is not as familiar with the subject as the writer.")
     End Sub
 
     ''' <summary>
@@ -401,8 +355,7 @@ Partial Public Class ConnectTur41
     Public Sub InrodcutoryParagraph(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "This section needs an introductory paragraph to help guide the reader. Introduce the key terms of this section to the reader."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "This section needs an introductory paragraph to help guide the reader. Introduce the key terms of this section to the reader.")
     End Sub
 
     ''' <summary>
@@ -412,22 +365,19 @@ Partial Public Class ConnectTur41
     Public Sub OrganizeTime(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "Organize your ideas in paragraph chronologically (i.e., in the order that they occurred)."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "Organize your ideas in paragraph chronologically (i.e., in the order that they occurred).")
     End Sub
 
     Public Sub Organizespatially(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "Organize your ideas in this paragraph spatially (e.g., lowest to highest)."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "Organize your ideas in this paragraph spatially (e.g., lowest to highest).")
     End Sub
 
     Public Sub OrganizeImportance(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "Organize your ideas in order of importance (e.g., most important to least important)."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "Organize your ideas in order of importance (e.g., most important to least important).")
     End Sub
 
     ''' <summary>
@@ -437,30 +387,26 @@ Partial Public Class ConnectTur41
     Public Sub SupportMainPoints(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "Every main point should have direct support from the literature."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "Every main point should have direct support from the literature.")
     End Sub
 
     Public Sub MoreSupport(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "The paragraph needs more support for your point."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "The paragraph needs more support for your point.")
     End Sub
 
     Public Sub BetterSupport(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
         ' The trailing space is inserted into the comment exactly as written.
-        Dim comment As Object = "There are better supports for your argument. "
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "There are better supports for your argument. ")
     End Sub
 
     Public Sub Revise(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "This section should be revised further."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "This section should be revised further.")
     End Sub
 
     ''' <summary>
@@ -470,36 +416,31 @@ Partial Public Class ConnectTur41
     Public Sub ParagraphTypeIllustrationTopicSentence(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "The topic sentence of an illustration paragraph either makes a statement or introduces the illustration(s)."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "The topic sentence of an illustration paragraph either makes a statement or introduces the illustration(s).")
     End Sub
 
     Public Sub ParagraphTypeIllustrationSeries(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "You should use a series of examples to support your topic."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "You should use a series of examples to support your topic.")
     End Sub
 
     Public Sub ParagraphTypeIllustrationNeed(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "You should use an example here to illustrate your point."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "You should use an example here to illustrate your point.")
     End Sub
 
     Public Sub ParagraphTypeIllustrationExtendedExample(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "Extend this example to help illustrate your point."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "Extend this example to help illustrate your point.")
     End Sub
 
     Public Sub ParagraphTypeIllustrationLogicalOrder(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "Arrange your examples in logical order (i.e., time, importance, or space)."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "Arrange your examples in logical order (i.e., time, importance, or space).")
     End Sub
 
     ''' <summary>
@@ -509,8 +450,7 @@ Partial Public Class ConnectTur41
     Public Sub ParagraphTypeNarrativeTopicSentence(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "The topic sentence of the first paragraph of a story should introduce that story."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "The topic sentence of the first paragraph of a story should introduce that story.")
     End Sub
 
     ''' <summary>
@@ -520,22 +460,19 @@ Partial Public Class ConnectTur41
     Public Sub ParagraphTypeNarrativeFirstPerson(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "Use first person (I or we) when telling an autobiographical story."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "Use first person (I or we) when telling an autobiographical story.")
     End Sub
 
     Public Sub ParagraphTypeNarrativeThirdPerson(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "Use third person (he, she, it or they) when you are telling a story that does not pertain to your own experience."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "Use third person (he, she, it or they) when you are telling a story that does not pertain to your own experience.")
     End Sub
 
     Public Sub ParagraphTypeNarrativeChronological(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "A narrative paragraph should be arranged chronologically within context (i.e. the order the events occurred)."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "A narrative paragraph should be arranged chronologically within context (i.e. the order the events occurred).")
     End Sub
 
     Public Sub ParagraphTypeNarrativeInteresting(ByVal control As Microsoft.Office.Core.IRibbonControl)
@@ -543,15 +480,13 @@ Partial Public Class ConnectTur41
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
         ' Visual Basic string literals have no escape sequences, so the backslash in and\or is
         ' inserted literally and not read as an escape.
-        Dim comment As Object = "A narrative paragraph should be meaningful and\or interesting to the reader."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "A narrative paragraph should be meaningful and\or interesting to the reader.")
     End Sub
 
     Public Sub ParagraphTypeNarrativeStayFocused(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "Generally, keep a single episode in one geographical location, with a consistent participant, or set of participants."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "Generally, keep a single episode in one geographical location, with a consistent participant, or set of participants.")
     End Sub
 
     ''' <summary>
@@ -562,7 +497,6 @@ Partial Public Class ConnectTur41
     Public Sub ParagraphTypeNarrativeDramatic(ByVal control As Microsoft.Office.Core.IRibbonControl)
         Dim cmt As Microsoft.Office.Interop.Word.Comments = Me.applicationObject.Selection.Comments
         Dim rng As Microsoft.Office.Interop.Word.Range = applicationObject.Selection.Range
-        Dim comment As Object = "Use effective grammatical ways to signal a story climax or rising tension, such as the historical present (i.e., using present tense in a historical event) and shorter clauses."
-        cmt.Add(rng, comment)
+        cmt.Add(rng, "Use effective grammatical ways to signal a story climax or rising tension, such as the historical present (i.e., using present tense in a historical event) and shorter clauses.")
     End Sub
 End Class
