@@ -4,9 +4,6 @@ Imports Microsoft.Office.Core
 Imports Microsoft.Office.Interop.Word
 
 Partial Public Class ConnectTur41
-    Implements Extensibility.IDTExtensibility2
-    Implements IRibbonExtensibility
-    Implements CustomComments.IComments
 
     '*******************************Part: CITATION*******************************
     '-----Theme: Guidelines-----

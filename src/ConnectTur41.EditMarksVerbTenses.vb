@@ -7,7 +7,6 @@ Imports Microsoft.Office.Core
 Imports CustomComments
 
 Partial Public Class ConnectTur41
-    Implements Extensibility.IDTExtensibility2, Microsoft.Office.Core.IRibbonExtensibility, CustomComments.IComments
 
 #Region "Comments"
 

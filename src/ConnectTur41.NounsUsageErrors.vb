@@ -8,9 +8,6 @@ Imports System.Resources
 Imports Microsoft.Office.Interop
 
 Partial Public Class ConnectTur41
-	Implements Extensibility.IDTExtensibility2
-       Implements IRibbonExtensibility
-       Implements CustomComments.IComments
 
 #Region "Added Variables"
 

@@ -7,9 +7,6 @@ Imports CustomComments
 
 
 Partial Public Class ConnectTur41
-    Implements Extensibility.IDTExtensibility2
-    Implements Microsoft.Office.Core.IRibbonExtensibility
-    Implements CustomComments.IComments
 
     ''' <summary>
     ''' Every handler below is a ribbon onAction callback. Office finds it by name through late

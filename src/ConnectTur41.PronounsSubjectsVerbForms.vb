@@ -6,7 +6,7 @@ Imports System.Runtime.InteropServices
 Imports Microsoft.Office.Interop
 Imports Microsoft.Office.Core
 
-Partial Public Class ConnectTur41 : Implements Extensibility.IDTExtensibility2 : Implements IRibbonExtensibility : Implements CustomComments.IComments
+Partial Public Class ConnectTur41
 
 
     ''' <summary>

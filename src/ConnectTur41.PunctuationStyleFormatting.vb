@@ -5,9 +5,6 @@ Imports Microsoft.Office.Interop.Word
 Imports System.Windows.Forms
 
 Partial Public Class ConnectTur41
-    Implements Extensibility.IDTExtensibility2
-    Implements IRibbonExtensibility
-    Implements CustomComments.IComments
 
     ''' <summary>
     ''' Ribbon onAction callbacks are resolved by name at run time, so each must stay Public with

@@ -4,9 +4,7 @@ Imports System.Runtime.InteropServices
 Imports Microsoft.Office.Interop
 Imports CustomComments
 
-Partial Public Class ConnectTur41 : Implements Extensibility.IDTExtensibility2
-    Implements IRibbonExtensibility
-    Implements IComments
+Partial Public Class ConnectTur41
 
 #Region "Comments"
 

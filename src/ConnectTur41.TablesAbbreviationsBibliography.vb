@@ -5,9 +5,6 @@ Imports Office = Microsoft.Office.Core
 Imports Word = Microsoft.Office.Interop.Word
 
 Partial Public Class ConnectTur41
-    Implements Extensibility.IDTExtensibility2
-    Implements Microsoft.Office.Core.IRibbonExtensibility
-    Implements CustomComments.IComments
 
 #Region "Numbers"
 
