@@ -9,11 +9,7 @@ Imports Microsoft.Office.Interop
 
 Partial Public Class ConnectTur41
 
-#Region "Added Variables"
-
-#End Region
-
-#Region "Modify Text Callback"
+#Region "Word Choice, Nouns and Spelling"
 
        ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
        ' Word Choice
